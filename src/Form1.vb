@@ -2,13 +2,14 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Double.Parse throws on blank or non-numeric text, as after a reset.
-        Dim hh As Double = Double.Parse(Depth.Text)
-        Dim TT As Double = Double.Parse(Period.Text)
-        Dim H As Double = Double.Parse(Wheight.Text)
-        Dim D As Double = Double.Parse(Diameter.Text)
-        Dim Sh As Double = Double.Parse(NumH.Text)
-        Dim ST As Double = Double.Parse(NumT.Text)
+        ' Blank or non-numeric text, as after a reset, is refused with a message.
+        Dim hh, TT, H, D, Sh, ST As Double
+        If Not (Double.TryParse(Depth.Text, hh) AndAlso Double.TryParse(Period.Text, TT) AndAlso
+                Double.TryParse(Wheight.Text, H) AndAlso Double.TryParse(Diameter.Text, D) AndAlso
+                Double.TryParse(NumH.Text, Sh) AndAlso Double.TryParse(NumT.Text, ST)) Then
+            MessageBox.Show("請輸入數值")
+            Exit Sub
+        End If
         Dim kd As Double
         Dim k As Double
 

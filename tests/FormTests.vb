@@ -44,10 +44,21 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub ComputeOnTheBlankBoxesOfAResetThrows()
-        Using f = ShownForm()
+    Public Sub ComputeOnTheBlankBoxesOfAResetShowsAMessageAndNoResult()
+        Using f = ShownForm(), closer As New Timer With {.Interval = 200}
+            Dim messages = 0
+            AddHandler closer.Tick, Sub()
+                                        For Each w In Application.OpenForms.Cast(Of Form).Where(Function(o) o IsNot f).ToList()
+                                            messages += 1
+                                            w.Close()
+                                        Next
+                                    End Sub
             Click(f, "Button2")
-            Assert.Throws(Of FormatException)(Sub() Click(f, "Button1"))
+            closer.Start()
+            Click(f, "Button1")
+            Assert.Equal(1, messages)
+            Assert.Equal("", f.Controls("Length").Text)
+            Assert.Equal("", f.Controls("MaxL").Text)
         End Using
     End Sub
 
