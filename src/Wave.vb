@@ -4,11 +4,12 @@ Public Class Wave
     Public Sub LateralForce(ByVal H As Double, ByVal T As Double, ByVal d As Double,
                             ByVal Zdiv As Double, ByVal Tdiv As Double, ByVal kd As Double,
                             ByVal k As Double, ByVal dia As Double)
-        Dim pai, omega, hv_coef, dz, dt, Umax, C_hv, ua, Z, ut As Double
+        Dim pai, omega, rho, dz, dt, Umax, C_hv, ua, Z, ut As Double
         Dim m, iz As Integer
         pai = 4 * Math.Atan(1.0)
         omega = 2 * pai / T
-        hv_coef = 1.0295616717635065
+        ' Sea water density (t/m³): unit weight 10.1 kN/m³ over g = 9.81 m/s².
+        rho = 10.1 / 9.81
         dz = d / Zdiv
         dt = T / Tdiv
         Umax = 0.5 * H * omega * T / dia
@@ -37,7 +38,7 @@ Public Class Wave
                 Z = -1 * (iz - 0.5) * dz
                 ua = Math.Cosh(k * (d + Z))
                 Uxmax = 0.5 * H * omega * ua / kh * Math.Sin(omega * ut)
-                FLmax_sum = FLmax_sum + 0.5 * C_hv * hv_coef * dia * Uxmax * Uxmax * dz
+                FLmax_sum = FLmax_sum + 0.5 * C_hv * rho * dia * Uxmax * Uxmax * dz
             Next iz
             If FLmax_sum > FLmax Then FLmax = FLmax_sum
         Next m
