@@ -25,9 +25,8 @@ Public Class Wave
             C_hv = -0.155 * Umax + 3.85
         End If
         FLmax = 0.0
-        Dim kh, ch_kh, Uxmax, FLmax_sum As Double
-        kh = Math.Sinh(kd)
-        ch_kh = Math.Cosh(kd)
+        Dim sinh_kd, Uxmax, FLmax_sum As Double
+        sinh_kd = Math.Sinh(kd)
         ' There are Tdiv+1 samples, so the times t=0 and t=T are both included.
         For m = 1 To Tdiv + 1
             ut = (m - 1) * dt
@@ -37,7 +36,7 @@ Public Class Wave
                 ' level.
                 Z = -1 * (iz - 0.5) * dz
                 ua = Math.Cosh(k * (d + Z))
-                Uxmax = 0.5 * H * omega * ua / kh * Math.Sin(omega * ut)
+                Uxmax = 0.5 * H * omega * ua / sinh_kd * Math.Sin(omega * ut)
                 FLmax_sum = FLmax_sum + 0.5 * C_hv * rho * dia * Uxmax * Uxmax * dz
             Next iz
             If FLmax_sum > FLmax Then FLmax = FLmax_sum
