@@ -43,9 +43,9 @@ Public Class Wave
         Next m
     End Sub
     Public Sub Newton(ByVal d As Double, ByVal T As Double)
-        Dim pai, g, x0, x, eps, errx As Double
+        Dim pai, g, x0, x, eps As Double
         Dim md As Integer
-        Dim z0, tanz, sech2z, tanhz, k As Double
+        Dim z0, sinhx, cothx, sinh2kd, k As Double
 
         pai = 4 * Math.Atan(1.0)
         g = 9.8
@@ -54,7 +54,6 @@ Public Class Wave
 
         x = 10.0
         eps = 1.0E-5
-        errx = 0.0
 
         k = 0.0
 
@@ -66,11 +65,11 @@ Public Class Wave
             x0 = Math.Sqrt(d)
             While Math.Abs(x) > eps
 
-                tanz = Math.Sinh(x0)
-                sech2z = Math.Cosh(x0) / tanz
+                sinhx = Math.Sinh(x0)
+                cothx = Math.Cosh(x0) / sinhx
                 ' This is a Newton step for x - z0*cosh(x)/sinh(x) = 0, which is x tanh x = z0
                 ' with z0 = omega²d/g.
-                k = x0 - (x0 - z0 * sech2z) / (1.0 + z0 * ((sech2z * sech2z) - 1.0))
+                k = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
                 ' The loop stops on the relative change between steps, not on the residual.
                 x = 1.0 - (k / x0)
                 x0 = k
@@ -79,9 +78,9 @@ Public Class Wave
         Else
             x0 = z0
             While Math.Abs(x) > eps
-                tanz = Math.Sinh(x0)
-                sech2z = Math.Cosh(x0) / tanz
-                k = x0 - (x0 - z0 * sech2z) / (1.0 + z0 * ((sech2z * sech2z) - 1.0))
+                sinhx = Math.Sinh(x0)
+                cothx = Math.Cosh(x0) / sinhx
+                k = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
                 x = 1.0 - (k / x0)
                 x0 = k
             End While
@@ -89,8 +88,8 @@ Public Class Wave
         kd = k
         L = (2 * pai) * d / kd
         C = 2 * pai * d / T / kd
-        tanhz = Math.Sinh(2 * kd)
-        Cg = (C / 2) * (1 + (2 * kd / tanhz))
+        sinh2kd = Math.Sinh(2 * kd)
+        Cg = (C / 2) * (1 + (2 * kd / sinh2kd))
         ' The local k holds the dimensionless kd, so Me.k is needed to store the wave number per
         ' metre (kd / d).
         Me.k = kd / d
