@@ -45,7 +45,7 @@ Public Class Wave
     Public Sub Newton(ByVal d As Double, ByVal T As Double)
         Dim pai, g, x0, x, eps As Double
         Dim md As Integer
-        Dim z0, sinhx, cothx, sinh2kd, k As Double
+        Dim z0, sinhx, cothx, sinh2kd, x1 As Double
 
         pai = 4 * Math.Atan(1.0)
         g = 9.8
@@ -55,11 +55,11 @@ Public Class Wave
         x = 10.0
         eps = 1.0E-5
 
-        k = 0.0
+        x1 = 0.0
 
         ' Above 100, tanh is taken as 1, so kd = z0 without iterating.
         If z0 > md Then
-            k = z0
+            x1 = z0
         ElseIf z0 < 1.0 Then
 
             x0 = Math.Sqrt(d)
@@ -69,10 +69,10 @@ Public Class Wave
                 cothx = Math.Cosh(x0) / sinhx
                 ' This is a Newton step for x - z0*cosh(x)/sinh(x) = 0, which is x tanh x = z0
                 ' with z0 = omega²d/g.
-                k = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
+                x1 = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
                 ' The loop stops on the relative change between steps, not on the residual.
-                x = 1.0 - (k / x0)
-                x0 = k
+                x = 1.0 - (x1 / x0)
+                x0 = x1
 
             End While
         Else
@@ -80,18 +80,17 @@ Public Class Wave
             While Math.Abs(x) > eps
                 sinhx = Math.Sinh(x0)
                 cothx = Math.Cosh(x0) / sinhx
-                k = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
-                x = 1.0 - (k / x0)
-                x0 = k
+                x1 = x0 - (x0 - z0 * cothx) / (1.0 + z0 * ((cothx * cothx) - 1.0))
+                x = 1.0 - (x1 / x0)
+                x0 = x1
             End While
         End If
-        kd = k
+        kd = x1
         L = (2 * pai) * d / kd
         C = 2 * pai * d / T / kd
         sinh2kd = Math.Sinh(2 * kd)
         Cg = (C / 2) * (1 + (2 * kd / sinh2kd))
-        ' The local k holds the dimensionless kd, so Me.k is needed to store the wave number per
-        ' metre (kd / d).
-        Me.k = kd / d
+        ' k is the wave number per metre.
+        k = kd / d
     End Sub
 End Class
