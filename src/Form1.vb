@@ -10,17 +10,12 @@ Public Class Form1
             MessageBox.Show("請輸入數值")
             Exit Sub
         End If
-        Dim kd As Double
-        Dim k As Double
-
         Dim A As New Wave
 
         ' kd, k and L are read after Newton runs.
         A.Newton(hh, TT)
-        kd = A.kd
-        k = A.k
         Length.Text = A.L.ToString("f2")
-        A.LateralForce(H, TT, hh, Sh, ST, kd, k, D)
+        A.LateralForce(H, TT, hh, Sh, ST, A.kd, A.k, D)
         MaxL.Text = A.FLmax.ToString("f2")
 
     End Sub
